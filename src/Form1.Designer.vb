@@ -442,7 +442,7 @@ Partial Class form1
         Me.tensulbl.ForeColor = System.Drawing.Color.Black
         Me.tensulbl.Location = New System.Drawing.Point(1125, 417)
         Me.tensulbl.Name = "tensulbl"
-        Me.tensulbl.Size = New System.Drawing.Size(143, 58)
+        Me.tensulbl.Size = New System.Drawing.Size(143, 64)
         Me.tensulbl.TabIndex = 5
         Me.tensulbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -517,7 +517,7 @@ Partial Class form1
         Me.mondaisaidailbl.ForeColor = System.Drawing.Color.Black
         Me.mondaisaidailbl.Location = New System.Drawing.Point(596, 527)
         Me.mondaisaidailbl.Name = "mondaisaidailbl"
-        Me.mondaisaidailbl.Size = New System.Drawing.Size(124, 59)
+        Me.mondaisaidailbl.Size = New System.Drawing.Size(124, 64)
         Me.mondaisaidailbl.TabIndex = 5
         Me.mondaisaidailbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -408,6 +408,37 @@ Public Class form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Loads the subject's workbook exlfilename + ".xlsx". Sheet k is set k: its first row holds the
+    ''' set's name ("未" for an unused slot) and description, each further row a question, its three
+    ''' choices and the number of the right choice. Set 1 is then the set in force.
+    ''' </summary>
+    Public Sub excelInput()
+        Dim reader As ExcelDataReader.IExcelDataReader
+        Dim k As Long
+
+        reader = ExcelDataReader.ExcelReaderFactory.CreateOpenXmlReader(IO.File.OpenRead(exlfilename + ".xlsx"))
+        For k = 1 To 10
+            reader.Read()
+            mondaiName(k) = reader.GetValue(0)
+            mondaisetumei(k) = reader.GetValue(1)
+            mondaiSaidai(k) = 0
+            Do While mondaiSaidai(k) < 50 AndAlso reader.Read()
+                mondaiSaidai(k) += 1
+                mondai(k, mondaiSaidai(k)) = reader.GetValue(0)
+                For j = 1 To 3
+                    sentakushi(k, j, mondaiSaidai(k)) = reader.GetValue(j)
+                Next j
+                seikai(k, mondaiSaidai(k)) = reader.GetValue(4)
+            Loop
+            reader.NextResult()
+        Next k
+        reader.Close()
+
+        Call modosucheck()
+        ichiRB.Checked = True
+    End Sub
+
     Private Sub kokugoRB_CheckedChanged(sender As Object, e As EventArgs) Handles kokugoRB.CheckedChanged
         exlfilename = CurDir() + "\data\国語"
         Call excelInput()
