@@ -177,7 +177,7 @@ Public Class form1
                 End If
 
                 ' On the closing "*", slFlg briefly holds the byte-width difference and is then
-                ' reset to 0.
+                ' reset to 0, and the group's reading and base are cleared for the next group.
                 If slFlg = 2 Then
                     If Encoding.GetEncoding("Shift_JIS").GetByteCount(Mojislash) _
                     > Encoding.GetEncoding("Shift_JIS").GetByteCount(Mojioya) Then
@@ -196,6 +196,7 @@ Public Class form1
                     End If
                     Mojitmp = Mojitmp + StrDup(slFlg \ 2, "─")
                     slFlg = 0
+                    Mojislash = "" : Mojioya = ""
                 End If
             ElseIf a = "/" Then
                 ' A "/" only switches to the base part inside an open "*" group; anywhere else it

@@ -179,6 +179,12 @@ Public Class FormTests
         form.MojiHyouji(main, lines)
         Assert.Equal("─", main)
         Assert.Equal(" か " & vbLf & "漢字", lines)
+
+        ' A second group is measured and shown alone, not after the first group's text.
+        main = "*かわ/川*と*うみ/海*"
+        form.MojiHyouji(main, lines)
+        Assert.Equal("─と─", main)
+        Assert.Equal("かわ    うみ" & vbLf & " 川      海 ", lines)
     End Sub
 
     Private Sub TickTimer()
