@@ -2,11 +2,10 @@ Imports System.Text
 Public Class form1
 
     Dim i, j As Integer
-    Dim rand As New Random()
-    Dim noA, noB, noC, mondaiCnt, mondaiMax, seikaiCnt, timeMax, timeCnt As Long
+    Dim noA, noC, mondaiCnt, mondaiMax, seikaiCnt, timeMax, timeCnt As Long
     Dim endFlg As Single
     Dim type As Long
-    Dim typeStr, filepath, exlfilename As String
+    Dim exlfilename As String
     Dim mondaiName(10), mondaisetumei(10) As String
     Dim mondai(10, 50), sentakushi(10, 3, 50), seikai(10, 50) As String
     Dim mondaiSaidai(10) As Long
@@ -237,7 +236,7 @@ Public Class form1
     Public Sub MondaiSakusei()
 
 
-        Dim HenkanQs, henkanPrn, HenkanQuest, PrintQuest As String
+        Dim HenkanQs, henkanPrn, HenkanQuest As String
         ' The counter is advanced before reading, so question numbers are 1-based. mondaiCnt is
         ' always the question now on screen, and it must stay within the array bound of 50.
         mondaiCnt += 1
