@@ -484,70 +484,70 @@ Public Class form1
         type = 1
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(1)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub niRB_CheckedChanged(sender As Object, e As EventArgs) Handles niRB.CheckedChanged
         type = 2
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(2)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub sanRB_CheckedChanged(sender As Object, e As EventArgs) Handles sanRB.CheckedChanged
         type = 3
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(3)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub yonRB_CheckedChanged(sender As Object, e As EventArgs) Handles yonRB.CheckedChanged
         type = 4
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(4)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub goRB_CheckedChanged(sender As Object, e As EventArgs) Handles goRB.CheckedChanged
         type = 5
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(5)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub rokuRB_CheckedChanged(sender As Object, e As EventArgs) Handles rokuRB.CheckedChanged
         type = 6
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(6)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub nanaRB_CheckedChanged(sender As Object, e As EventArgs) Handles nanaRB.CheckedChanged
         type = 7
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(7)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub hachiRB_CheckedChanged(sender As Object, e As EventArgs) Handles hachiRB.CheckedChanged
         type = 8
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(8)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub kuRB_CheckedChanged(sender As Object, e As EventArgs) Handles kuRB.CheckedChanged
         type = 9
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(9)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     Private Sub juuRB_CheckedChanged(sender As Object, e As EventArgs) Handles juuRB.CheckedChanged
         type = 10
         mondaiMax = mondaiSaidai(type)
         mondaisaidailbl.Text = mondaiMax
-        setumeiLbl.Text = mondaisetumei(10)
+        setumeiLbl.Text = mondaisetumei(type)
     End Sub
 
     ''' <summary>
