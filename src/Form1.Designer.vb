@@ -41,7 +41,7 @@ Partial Class form1
         Me.goRB = New System.Windows.Forms.RadioButton()
         Me.niRB = New System.Windows.Forms.RadioButton()
         Me.ichiRB = New System.Windows.Forms.RadioButton()
-        Me.mondaisuGrpB = New System.Windows.Forms.GroupBox()
+        Me.jikanGrpB = New System.Windows.Forms.GroupBox()
         Me.tm4RB = New System.Windows.Forms.RadioButton()
         Me.tm3RB = New System.Windows.Forms.RadioButton()
         Me.tm2RB = New System.Windows.Forms.RadioButton()
@@ -70,7 +70,7 @@ Partial Class form1
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.MondaiMaelbl = New System.Windows.Forms.Label()
         Me.typeGrpB.SuspendLayout()
-        Me.mondaisuGrpB.SuspendLayout()
+        Me.jikanGrpB.SuspendLayout()
         Me.kyoukaGrpB.SuspendLayout()
         Me.koGB.SuspendLayout()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -258,19 +258,19 @@ Partial Class form1
         Me.ichiRB.TabStop = True
         Me.ichiRB.UseVisualStyleBackColor = True
         '
-        'mondaisuGrpB
+        'jikanGrpB
         '
-        Me.mondaisuGrpB.BackColor = System.Drawing.Color.PeachPuff
-        Me.mondaisuGrpB.Controls.Add(Me.tm4RB)
-        Me.mondaisuGrpB.Controls.Add(Me.tm3RB)
-        Me.mondaisuGrpB.Controls.Add(Me.tm2RB)
-        Me.mondaisuGrpB.Controls.Add(Me.tm1RB)
-        Me.mondaisuGrpB.Location = New System.Drawing.Point(833, 514)
-        Me.mondaisuGrpB.Name = "mondaisuGrpB"
-        Me.mondaisuGrpB.Size = New System.Drawing.Size(435, 72)
-        Me.mondaisuGrpB.TabIndex = 7
-        Me.mondaisuGrpB.TabStop = False
-        Me.mondaisuGrpB.Text = "③　時間（じかん）を決（き）めましょう"
+        Me.jikanGrpB.BackColor = System.Drawing.Color.PeachPuff
+        Me.jikanGrpB.Controls.Add(Me.tm4RB)
+        Me.jikanGrpB.Controls.Add(Me.tm3RB)
+        Me.jikanGrpB.Controls.Add(Me.tm2RB)
+        Me.jikanGrpB.Controls.Add(Me.tm1RB)
+        Me.jikanGrpB.Location = New System.Drawing.Point(833, 514)
+        Me.jikanGrpB.Name = "jikanGrpB"
+        Me.jikanGrpB.Size = New System.Drawing.Size(435, 72)
+        Me.jikanGrpB.TabIndex = 7
+        Me.jikanGrpB.TabStop = False
+        Me.jikanGrpB.Text = "③　時間（じかん）を決（き）めましょう"
         '
         'tm4RB
         '
@@ -590,7 +590,7 @@ Partial Class form1
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.mondaisuGrpB)
+        Me.Controls.Add(Me.jikanGrpB)
         Me.Controls.Add(Me.typeGrpB)
         Me.Controls.Add(Me.tensulbl)
         Me.Controls.Add(Me.mondaisaidailbl)
@@ -610,8 +610,8 @@ Partial Class form1
         Me.Text = "めざせ！パーフェクト"
         Me.typeGrpB.ResumeLayout(False)
         Me.typeGrpB.PerformLayout()
-        Me.mondaisuGrpB.ResumeLayout(False)
-        Me.mondaisuGrpB.PerformLayout()
+        Me.jikanGrpB.ResumeLayout(False)
+        Me.jikanGrpB.PerformLayout()
         Me.kyoukaGrpB.ResumeLayout(False)
         Me.kyoukaGrpB.PerformLayout()
         Me.koGB.ResumeLayout(False)
@@ -633,7 +633,7 @@ Partial Class form1
     Friend WithEvents sanRB As RadioButton
     Friend WithEvents niRB As RadioButton
     Friend WithEvents ichiRB As RadioButton
-    Friend WithEvents mondaisuGrpB As GroupBox
+    Friend WithEvents jikanGrpB As GroupBox
     Friend WithEvents tm3RB As RadioButton
     Friend WithEvents tm2RB As RadioButton
     Friend WithEvents tm1RB As RadioButton
