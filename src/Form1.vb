@@ -69,9 +69,9 @@ Public Class form1
             rokuRB.Visible = True
             rokuRB.Text = mondaiName(6)
         Else
-            rokuRB.Text=""
+            rokuRB.Text = ""
             rokuRB.Enabled = False
-            rokuRB.Visible=False
+            rokuRB.Visible = False
         End If
         If mondaiName(7) <> "未" Then
             nanaRB.Enabled = True
@@ -216,7 +216,7 @@ Public Class form1
                     MojiKakko = MojiKakko + a
                 ElseIf onFlg = 1 And slFlg = 0 Then
                     huri = huri + a
-                    a = Space(Encoding.GetEncoding("shift_JIS").GetByteCount(a))
+                    a = Space(Encoding.GetEncoding("Shift_JIS").GetByteCount(a))
                     Mojitmp = Mojitmp + a
                     MojiKakko = MojiKakko + a + a
                 ElseIf onFlg = 0 And slFlg = 1 Then
