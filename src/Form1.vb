@@ -3,7 +3,7 @@ Public Class form1
 
     Dim i, j As Integer
     Dim noA, noC, mondaiCnt, mondaiMax, seikaiCnt, timeMax, timeCnt As Long
-    Dim endFlg As Single
+    Dim endFlg As Integer
     Dim type As Long
     Dim exlfilename As String
     Dim mondaiName(10), mondaisetumei(10) As String
